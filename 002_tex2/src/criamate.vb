@@ -1,0 +1,221 @@
+Imports System.IO
+Imports Autodesk.AutoCAD.Runtime
+Imports Autodesk.AutoCAD.ApplicationServices
+Imports Autodesk.AutoCAD.DatabaseServices
+Imports Autodesk.AutoCAD.EditorInput
+Imports Autodesk.AutoCAD.Geometry
+
+Public Class criamate
+    Dim pastadomus As String
+    Dim idioma As String
+    Dim localizacao As String
+    Dim passo As String
+    Dim novatext As String
+    Dim contadorlist3 As String
+    Private Sub criamate_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The path becomes the plug-in folder only while the DLL is named tex.dll. For example,
+        ' "C:\plug\tex.dll" becomes "C:\plug\", with the trailing backslash kept for the file
+        ' names appended below.
+        pastadomus = Reflection.Assembly.GetExecutingAssembly.Location
+        pastadomus = Replace(pastadomus, "tex.dll", "")
+        Dim linha As Integer = 1
+        Dim scrollbar As Integer = 2
+        Dim fso = CreateObject("Scripting.FileSystemObject")
+        'LÉ INDICAÇÃO SOBRE O IDIOMA ESCOLHIDO
+        'UTILIZADOR ESCOLHEU INGLÊS (e=2) OU PORTUGUÊS(e=1)
+        Dim readstream = fso.OpenTextFile(pastadomus & "idioma.txt", linha)
+        ' Only the last line of idioma.txt is kept. An empty file leaves idioma unset.
+        Do Until readstream.AtEndOfStream = True
+            Dim linhaA = readstream.ReadLine()
+            idioma = linhaA.ToString
+        Loop
+        ' This is a string comparison, so any last line sorting after "1", such as "2", switches
+        ' to the Spanish texts.
+        If idioma > "1" Then
+            Label2.Text = "Seleccione una textura que se aplicará a nuevo material:"
+            Button2.Image = My.Resources.btFinal_cast
+        End If
+
+        carregainicio()
+
+    End Sub
+    Sub carregainicio()
+
+        Dim linha As Integer = 1
+        Dim scrollbar As Integer = 2
+        ListBox1.Items.Clear()
+        ListBox3.Items.Clear()
+
+        'DETERMINA MATERIAL ESCOLHIDO
+        'LE EM materialnovo.txt que foi adicionado pelo Form1 apenas quando utilizador escolheu "AdicionarNovo"
+        'A view deste form é o ultimo material escolhido em Form1
+        Dim fso2 = CreateObject("Scripting.FileSystemObject")
+        Dim readstream2 = fso2.OpenTextFile(pastadomus & "materialnovo.txt", linha)
+        Dim linhaAI = readstream2.ReadLine()
+        TextBox1.Text = linhaAI
+        readstream2.close()
+
+        'POPULA LISTBOX1  COM VALORES DE MATERIAIS DO PROJETO
+        Dim fso = CreateObject("Scripting.FileSystemObject")
+        Dim readstream = fso.OpenTextFile(pastadomus & "materiaisprojeto.txt", linha)
+        Do While Not (readstream.AtEndofStream = True)
+            Dim linhaA = readstream.ReadLine
+            ListBox1.Items.Add(linhaA)
+        Loop
+        ' A name missing from the list leaves SelectedIndex at -1, and no texture row is selected.
+        ListBox1.SelectedItem = TextBox1.Text
+        readstream.close()
+
+
+        '"LINHA" DO ICO e INDEX DA LISTA SÃO COLOCADOS EM passo
+        '" passo " IDENTIFICA LINHA A SER EDITADA EM textura.txt E ListBox3.SELECTEDINDEX em IMAGEM()
+        linha = 1
+        scrollbar = 2
+        contadorlist3 = 0
+
+
+        'VERIFICA SELEÇÃO EM LISTBOX1
+        'PASSA A SELEÇÃO PARA LISTBOX3
+        'CARREGA CAMINHO DE IMAGEM EM LISTBOX3.SELECTEDITEM
+        'COLOCA IMAGEM MATCHING NA PICTUREBOX1 E CAMINHO NA TEXTBOX2
+        Dim fso3 = CreateObject("Scripting.FileSystemObject")
+        Dim readstream3 = fso3.OpenTextFile(pastadomus & "passo.txt", linha)
+        Do
+            If readstream3.AtEndOfStream = True Then Exit Do
+            Dim linhaA = readstream3.ReadLine
+            contadorlist3 += 1
+            ListBox3.Items.Add(linhaA)
+
+        Loop
+        passo = ListBox1.SelectedIndex
+        ' Line N of passo.txt holds the texture path for line N of materiaisprojeto.txt, so both
+        ' files must keep the same order.
+        ListBox3.SelectedIndex = ListBox1.SelectedIndex
+        localizacao = ListBox3.SelectedItem
+        TextBox2.Text = localizacao
+
+        PictureBox1.Image = Bitmap.FromFile(localizacao)
+
+    End Sub
+    Public Function FileExist(ByRef asPath As String) As Boolean
+        'PERMITE VERIFICAR SE PATH INSERIDO LEVA A UM PATH EXIXTENTE
+        'RETORNA TRUE SE PATH ENCONTRADO E 'VERDADEIRO'
+
+
+        If asPath = "" Then
+            FileExist = False
+
+        ElseIf UCase$(Dir(asPath)) = UCase$(TrimPath(asPath)) Then
+
+            FileExist = True
+
+        Else
+            FileExist = False
+        End If
+
+    End Function
+
+    Public Function TrimPath(ByVal asPath As String) As String
+        'RECEBE PATH COMO INPUT
+        'RETORNA O NOME DO ARQUIVO SEM AS PASTAS
+
+
+        Dim s As Short
+
+        If Len(asPath) = 0 Then
+            MsgBox("erro")
+
+        End If
+
+
+        ' This cuts up to each backslash in turn: "C:\a\b.jpg" becomes "a\b.jpg" and then "b.jpg".
+        ' Forward slashes are not cut.
+        Do
+            s = InStr(asPath, "\")
+            If s = 0 Then Exit Do
+            asPath = Microsoft.VisualBasic.Right(asPath, Len(asPath) - s)
+        Loop
+
+        TrimPath = asPath
+    End Function
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        trocatextura()
+
+    End Sub
+    Sub trocatextura()
+
+        OpenFileDialog1.Filter = "JPEG|*.Jpg"
+
+        'LOCAL CASO EXISTA CAMINHO NA LISTBOX3 ABRE NESSE LOCAL
+        If FileExist(localizacao) = False Then
+            OpenFileDialog1.InitialDirectory = ListBox3.SelectedItem
+        End If
+
+        OpenFileDialog1.InitialDirectory = TextBox2.Text
+        OpenFileDialog1.FileName = ""
+        If OpenFileDialog1.ShowDialog = DialogResult.OK Then 'Se entrada válida
+            novatext = OpenFileDialog1.FileName
+            TextBox2.Text = novatext
+            PictureBox1.Image = Bitmap.FromFile(novatext)
+            atualiza()
+
+        Else
+            Exit Sub
+        End If
+
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        MsgBox("Novo material " & TextBox1.Text & " criado com sucesso!")
+        Me.Close()
+        materiais.chamamate2()
+        carreganovo()
+
+    End Sub
+    Sub atualiza()
+        ' A row must be selected in ListBox3, or ToString fails on Nothing.
+        Dim materialnovo As String = ListBox3.SelectedItem.ToString
+        Dim localnovo As String = novatext
+
+        Dim fileReaderS = CreateObject("Scripting.FileSystemObject")
+        Dim readStream = fileReaderS.OpenTextFile((pastadomus & "passo.txt"), 1)
+
+
+        Dim numerolinha As String
+        Dim numeroicone As Integer
+        Dim antes As String = String.Empty
+        Dim escrever As Object
+        Dim textovar As String
+        numeroicone = -1
+        While readStream.AtEndofStream <> True
+            numerolinha = readStream.ReadLine
+            numeroicone += 1
+            ' Only the line at the selected zero-based position is replaced. All other lines are
+            ' copied in order.
+            If numeroicone = ListBox1.SelectedIndex Then
+                antes = antes & novatext & Environment.NewLine
+            Else
+                antes = antes & numerolinha & Environment.NewLine
+            End If
+        End While
+        numeroicone = -1
+        textovar = pastadomus & "passo.txt"
+        Dim myFS = CreateObject("Scripting.FileSystemObject")
+        ' The True argument overwrites passo.txt. Since antes already ends with a newline,
+        ' WriteLine leaves an empty last line.
+        escrever = myFS.CreateTextFile(textovar, True)
+        escrever.WriteLine(antes)
+        escrever.Close()
+        ' The reload shows the path just saved.
+        carregainicio()
+    End Sub
+    Sub carreganovo()
+        Me.Close()
+        ' "_.TEX " runs the global TEX command, and its trailing space acts as Enter. The command
+        ' is queued and starts after the current one ends.
+        Autodesk.AutoCAD.ApplicationServices.Application.DocumentManager.MdiActiveDocument.SendStringToExecute("_.TEX ", True, False, False)
+
+    End Sub
+
+End Class
