@@ -43,13 +43,13 @@ Public Class AccessoriesForm
     ''' </summary>
     Private Sub gravahard()
         ' coloca nomeamento na hard
-        A = Chr$(3) + "40N" + "7" + Chr$(54) + "XC01"
+        A = Chr(3) + "40N" + "7" + Chr(54) + "XC01"
         i = C500(A)
         ' Mid$ keeps at most the first two characters of nace, e.g. "ip" gives Chr(2) + "ip" +
         ' Chr(24), four characters.
-        A = Chr$(2) + Mid$(nace, 1, 2) + Chr$(24)
+        A = Chr(2) + Mid$(nace, 1, 2) + Chr(24)
         i = C500(A)
-        A = Chr$(5) + "40N" + "7" + Chr$(54) + "XC01"
+        A = Chr(5) + "40N" + "7" + Chr(54) + "XC01"
         i = C500(A)
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

@@ -8,10 +8,11 @@ Partial Class acessorios
 
 
     ''' <summary>
-    ''' The Ansi declaration passes the string as 8-bit characters. ByRef lets the DLL return data
-    ''' in the same buffer, which the Load handler relies on.
+    ''' The Ansi declaration passes the string as 8-bit characters. A ByVal string in a Declare is
+    ''' handed over as a buffer that the DLL may write into and that is copied back into the
+    ''' variable, which the Load handler relies on.
     ''' </summary>
-    Private Declare Ansi Function C500 Lib "c50032.DLL" (ByRef Entra As String) As Short
+    Private Declare Ansi Function C500 Lib "c50032.DLL" (ByVal Entra As String) As Short
 
 
     Public Sub New()
@@ -127,7 +128,7 @@ Partial Class acessorios
         _lastResult = C500(_payload)
         _payload = Chr(1) & "xx" & Chr(24)
         _lastResult = C500(_payload)
-        ' C500 takes the string ByRef and can write into it, so this reads characters 2 and 3 of
+        ' C500 can write into the string it is given, so this reads characters 2 and 3 of
         ' the returned buffer, skipping the leading control character. If the call leaves the
         ' buffer unchanged, the result is "xx", no branch below matches, and caminho and
         ' ace_inicial keep whatever they held before.
