@@ -39,6 +39,12 @@ Public Module Session
     End Function
 
     Public Function Run(ByVal commands As String, ParamArray ByVal steps() As DialogStep) As String
+        Console.SetIn(New StringReader(commands))
+        Return Watch(Sub() GetType(Autodesk.AutoCAD.ApplicationServices.Application).Assembly.EntryPoint.Invoke(Nothing, Nothing), steps)
+    End Function
+
+    ''' <summary>Runs a job, taking its dialogs through the steps, and gives what it printed.</summary>
+    Public Function Watch(ByVal job As Action, ParamArray ByVal steps() As DialogStep) As String
         Dim pending As New Queue(Of DialogStep)(steps)
         Dim failure As Exception = Nothing
         Dim clock = Diagnostics.Stopwatch.StartNew()
@@ -66,10 +72,9 @@ Public Module Session
         Dim captured = open(output, 1) ' O_WRONLY
         dup2(captured, 1)
         close(captured)
-        Console.SetIn(New StringReader(commands))
         timer.Start()
         Try
-            GetType(Autodesk.AutoCAD.ApplicationServices.Application).Assembly.EntryPoint.Invoke(Nothing, Nothing)
+            job()
         Finally
             timer.Dispose()
             RemoveHandler Application.ThreadException, onError

@@ -133,6 +133,16 @@ Public Class TexTests
                      "acedInvoke c:MATE11" & vbLf & "acedInvoke c:MATE2" & vbLf & "Command: " & vbLf, output)
     End Sub
 
+    <Fact>
+    Public Sub CriaTexWrappersRunTheirLispFunctions()
+        Dim output = Watch(Sub()
+                               tex2.materiais.CriaTex1()
+                               tex2.materiais.CriaTex2()
+                           End Sub)
+
+        Assert.Equal("acedInvoke c:Criatex1" & vbLf & "acedInvoke c:Criatex2" & vbLf, output)
+    End Sub
+
     <Theory>
     <InlineData("2|1", "Materiais do projeto:", "Selecione uma textura para ser aplicada ao novo material:")>
     <InlineData("1|2", "Materiales del proyecto:", "Seleccione una textura que se aplicará a nuevo material:")>

@@ -26,21 +26,25 @@ Module CommandLine
             Console.Write("Command: ")
             Dim line As String = Console.ReadLine()
             If line Is Nothing Then Exit Do
-            Run(line)
+            Execute(line)
             While queued.Count > 0
-                ' A space or a line end stands for Enter; the _ and . prefixes ask for the global,
-                ' built-in name.
-                For Each word As String In queued.Dequeue().Split({" "c, ControlChars.Cr, ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
-                    Run(word.TrimStart("_"c, "."c))
-                Next
+                Execute(queued.Dequeue())
             End While
         Loop
         Console.WriteLine()
     End Sub
 
+    ''' <summary>
+    ''' Runs the commands in what was typed or queued: a space or a line end stands for Enter, and
+    ''' the _ and . prefixes ask for the global, built-in name.
+    ''' </summary>
+    Private Sub Execute(ByVal input As String)
+        For Each word As String In input.Split({" "c, ControlChars.Cr, ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
+            Run(word.TrimStart("_"c, "."c))
+        Next
+    End Sub
+
     Private Sub Run(ByVal name As String)
-        name = name.Trim()
-        If name = "" Then Return
         Dim method As MethodInfo = Nothing
         If Not Commands.TryGetValue(name, method) Then
             Console.WriteLine("Unknown command """ & name.ToUpperInvariant() & """.  Press F1 for help.")
