@@ -71,6 +71,40 @@ Public Class AceTests
     End Sub
 
     <Theory>
+    <InlineData("1", "Button15", "7c", 0, "Dec 01")>
+    <InlineData("2", "Button14", "pe", 0, "pe01")>
+    <InlineData("2", "Button8", "oc", 38, "porta revista 1")>
+    <InlineData("2", "Button9", "uc", 39, "bebedero 1")>
+    Public Sub EachCategoryOpensItsOwnCatalogueUnderItsOwnLabels(ByVal idioma As String, ByVal category As String, ByVal code As String, ByVal index As Integer, ByVal label As String)
+        Dim entries As Object() = Nothing
+        Dim output = Catalogue(idioma, category,
+            Sub(catalogue)
+                entries = Find(Of ListBox)(catalogue, "Listbox1").Items.Cast(Of Object).ToArray()
+                Click(catalogue, "CommandButton2")
+            End Sub)
+
+        Assert.StartsWith("Command: " & Start & "C500 <2>" & code & "<24>", output)
+        Assert.Single(entries, label)
+        Assert.Equal(label, entries(index))
+    End Sub
+
+    <Fact>
+    Public Sub ACatalogueOpenedWithNoCategoryOnTheKeyShowsAnEmptyList()
+        Catalogue("1", "Button7", Sub(catalogue) Click(catalogue, "CommandButton2"))
+        Dim entries = -1
+
+        Dim output = Watch(AddressOf acessorios.AceCommands.abre,
+            New DialogStep("acessorios",
+                Sub(catalogue)
+                    entries = Find(Of ListBox)(catalogue, "Listbox1").Items.Count
+                    Click(catalogue, "CommandButton2")
+                End Sub))
+
+        Assert.Equal(0, entries)
+        Assert.Equal(Read & Start & "C500 <2>es<24>" & vbLf & Finish, output)
+    End Sub
+
+    <Theory>
     <InlineData(-1, "xx")>
     <InlineData(11, "12")>
     Public Sub InserirSendsTheIndexAsTwoCharacters(ByVal index As Integer, ByVal sent As String)

@@ -30,6 +30,8 @@ Public Module Session
     End Function
     <DllImport("libc")> Private Function close(ByVal fd As Integer) As Integer
     End Function
+    <DllImport("libc")> Private Function readlink(ByVal path As String, ByVal buffer As Byte(), ByVal size As IntPtr) As IntPtr
+    End Function
 
     Private output As String
 
@@ -87,6 +89,13 @@ Public Module Session
         Dim text = Printed()
         File.Delete(output)
         Return text
+    End Function
+
+    ''' <summary>How many of this process's open files are that file of the folder.</summary>
+    Public Function Held(ByVal name As String) As Integer
+        Dim buffer(4095) As Byte
+        Return Directory.GetFiles("/proc/self/fd").Count(
+            Function(fd) Text.Encoding.UTF8.GetString(buffer, 0, Math.Max(0, readlink(fd, buffer, New IntPtr(buffer.Length)).ToInt32())) = Path.Combine(Folder, name))
     End Function
 
     ''' <summary>The control of that name on a dialog.</summary>

@@ -31,6 +31,15 @@ Public Class TexTests
             End Sub)
     End Function
 
+    ''' <summary>The file dialog of criamate's search, with that file picked.</summary>
+    Private Shared Function Picked(ByVal file As String) As DialogStep
+        Return New DialogStep("DialogForm",
+            Sub(picker)
+                picker.Controls.OfType(Of ComboBox).First(Function(box) box.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                picker.Controls.OfType(Of Button).First(Function(button) button.Text = "Open").PerformClick()
+            End Sub)
+    End Function
+
     <Fact>
     Public Sub TexRunsMate11ThenShowsTheMaterialsThenRunsMate2()
         Dim before As String = Nothing, materials As String() = Nothing, texture As String = Nothing
@@ -110,11 +119,7 @@ Public Class TexTests
                     before = Find(Of TextBox)(criamate, "TextBox2").Text
                     Click(criamate, "Button1")
                 End Sub),
-            New DialogStep("DialogForm",
-                Sub(picker)
-                    picker.Controls.OfType(Of ComboBox).First(Function(box) box.DropDownStyle = ComboBoxStyle.DropDown).Text = tijolo
-                    picker.Controls.OfType(Of Button).First(Function(button) button.Text = "Open").PerformClick()
-                End Sub),
+            Picked(tijolo),
             New DialogStep("criamate",
                 Sub(criamate)
                     after = Find(Of TextBox)(criamate, "TextBox2").Text
@@ -127,10 +132,31 @@ Public Class TexTests
         Assert.Equal(vidro, before)
         Assert.Equal(tijolo, after)
         Assert.Equal(New Size(4, 4), preview.Size)
-        Assert.Equal({madeira, tijolo}, File.ReadAllLines(Path.Combine(Folder, "passo.txt")).Take(2))
+        Assert.Equal({madeira, tijolo}, File.ReadAllLines(Path.Combine(Folder, "passo.txt")))
+        Assert.Equal(0, Held("passo.txt"))
         Assert.Equal("Command: acedInvoke c:MATE11" & vbLf & "acedInvoke c:novovidro" & vbLf & "acedInvoke c:MATE11" & vbLf &
                      "acedInvoke c:MATE2" & vbLf & "acedInvoke c:MATE2" & vbLf &
                      "acedInvoke c:MATE11" & vbLf & "acedInvoke c:MATE2" & vbLf & "Command: " & vbLf, output)
+    End Sub
+
+    <Fact>
+    Public Sub CriamateShowsNoTextureForAMaterialMissingFromTheProjectAndKeepsPasso()
+        Dim texture As String = Nothing, preview As Image = Nothing
+        Run("TEX" & vbLf,
+            NewEntry("Pedra"),
+            New DialogStep("novomate", Sub(novomate) Click(novomate, "btn_plastico")),
+            New DialogStep("criamate",
+                Sub(criamate)
+                    texture = Find(Of TextBox)(criamate, "TextBox2").Text
+                    preview = Find(Of PictureBox)(criamate, "PictureBox1").Image
+                    Click(criamate, "Button1")
+                End Sub),
+            Picked(Jpeg("tijolo.jpg")),
+            New DialogStep("criamate", Sub(criamate) criamate.Close()))
+
+        Assert.Equal("", texture)
+        Assert.Null(preview)
+        Assert.Equal({madeira, vidro}, File.ReadAllLines(Path.Combine(Folder, "passo.txt")))
     End Sub
 
     <Fact>

@@ -29,6 +29,7 @@ Public Class criamate
             Dim linhaA = readstream.ReadLine()
             idioma = linhaA.ToString
         Loop
+        readstream.close()
         ' This is a string comparison, so any last line sorting after "1", such as "2", switches
         ' to the Spanish texts.
         If idioma > "1" Then
@@ -87,14 +88,20 @@ Public Class criamate
             ListBox3.Items.Add(linhaA)
 
         Loop
+        readstream3.close()
         passo = ListBox1.SelectedIndex
         ' Line N of passo.txt holds the texture path for line N of materiaisprojeto.txt, so both
-        ' files must keep the same order.
+        ' files must keep the same order. A material missing from the list leaves no row selected,
+        ' no path and no preview.
         ListBox3.SelectedIndex = ListBox1.SelectedIndex
         localizacao = ListBox3.SelectedItem
         TextBox2.Text = localizacao
 
-        PictureBox1.Image = Bitmap.FromFile(localizacao)
+        If localizacao <> "" Then
+            Dim anterior As Image = PictureBox1.Image
+            PictureBox1.Image = Bitmap.FromFile(localizacao)
+            If anterior IsNot Nothing Then anterior.Dispose()
+        End If
 
     End Sub
     Public Function FileExist(ByRef asPath As String) As Boolean
@@ -157,7 +164,9 @@ Public Class criamate
         If OpenFileDialog1.ShowDialog = DialogResult.OK Then 'Se entrada válida
             novatext = OpenFileDialog1.FileName
             TextBox2.Text = novatext
+            Dim anterior As Image = PictureBox1.Image
             PictureBox1.Image = Bitmap.FromFile(novatext)
+            If anterior IsNot Nothing Then anterior.Dispose()
             atualiza()
 
         Else
@@ -174,8 +183,8 @@ Public Class criamate
 
     End Sub
     Sub atualiza()
-        ' A row must be selected in ListBox3, or ToString fails on Nothing.
-        Dim materialnovo As String = ListBox3.SelectedItem.ToString
+        ' With no row selected in ListBox3 this is Nothing, and no line of passo.txt is replaced.
+        Dim materialnovo As String = CStr(ListBox3.SelectedItem)
         Dim localnovo As String = novatext
 
         Dim fileReaderS = CreateObject("Scripting.FileSystemObject")
@@ -199,13 +208,13 @@ Public Class criamate
                 antes = antes & numerolinha & Environment.NewLine
             End If
         End While
+        readStream.close()
         numeroicone = -1
         textovar = pastadomus & "passo.txt"
         Dim myFS = CreateObject("Scripting.FileSystemObject")
-        ' The True argument overwrites passo.txt. Since antes already ends with a newline,
-        ' WriteLine leaves an empty last line.
+        ' The True argument overwrites passo.txt. antes already ends each line with a newline.
         escrever = myFS.CreateTextFile(textovar, True)
-        escrever.WriteLine(antes)
+        escrever.Write(antes)
         escrever.Close()
         ' The reload shows the path just saved.
         carregainicio()

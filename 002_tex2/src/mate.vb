@@ -36,7 +36,9 @@ Public Class mate
 
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
         TextBox2.Text = texturas(ListBox1.SelectedIndex)
+        Dim anterior As Image = PictureBox1.Image
         PictureBox1.Image = Bitmap.FromFile(TextBox2.Text)
+        If anterior IsNot Nothing Then anterior.Dispose()
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

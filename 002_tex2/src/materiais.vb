@@ -107,6 +107,7 @@ Public Class materiais
         Dim tMat As New mate
 
         tMat.ShowDialog()
+        tMat.Dispose()
 
         chamamate2()
     End Sub
@@ -117,6 +118,7 @@ Public Class materiais
         Dim nMat As New novomate
 
         nMat.ShowDialog()
+        nMat.Dispose()
     End Sub
 
     Public Shared Sub abrecriamate()
@@ -128,6 +130,7 @@ Public Class materiais
         Dim cMat As New criamate
 
         cMat.ShowDialog()
+        cMat.Dispose()
 
     End Sub
 
@@ -138,6 +141,7 @@ Public Class materiais
         Dim mPis As New piso
 
         mPis.ShowDialog()
+        mPis.Dispose()
     End Sub
 
 

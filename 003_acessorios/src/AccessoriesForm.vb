@@ -181,7 +181,7 @@ Public Class AccessoriesForm
         If idioma = "1" Then
             nace = "pe"
         Else
-            nace = "7c"
+            nace = "pe"
         End If
         Call gravahard()
         Me.Close()
@@ -189,9 +189,9 @@ Public Class AccessoriesForm
     End Sub
     Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
         If idioma = "1" Then
-            nace = "up"
+            nace = "7c"
         Else
-            nace = "uc"
+            nace = "7c"
         End If
         Call gravahard()
         Me.Close()

@@ -88,6 +88,7 @@ Public Class AceCommands
 
         Dim at As New acessorios
         Autodesk.AutoCAD.ApplicationServices.Application.ShowModalDialog(at)
+        at.Dispose()
 
     End Sub
     Public Shared Sub menu()
@@ -95,6 +96,7 @@ Public Class AceCommands
         Dim at As New AccessoriesForm
         ' Blocks until the form closes.
         Autodesk.AutoCAD.ApplicationServices.Application.ShowModalDialog(at)
+        at.Dispose()
 
     End Sub
 

@@ -291,7 +291,7 @@ Partial Public Class acessorios
         Listbox1.Items.Add("porta foto 3")
         Listbox1.Items.Add("porta foto 4")
         Listbox1.Items.Add("porta foto 5")
-        Listbox1.Items.Add("porta foto 1")
+        Listbox1.Items.Add("porta revista 1")
         Listbox1.Items.Add("pote 1")
         Listbox1.Items.Add("porta revista")
         Listbox1.Items.Add("pote 2")

@@ -594,7 +594,7 @@ Partial Public Class acessorios
         Listbox1.Items.Add("florero 9")
         Listbox1.Items.Add("florero 10")
         Listbox1.Items.Add("florero 15")
-        Listbox1.Items.Add("juguete 1")
+        Listbox1.Items.Add("bebedero 1")
         Listbox1.Items.Add("juguete 1")
         Listbox1.Items.Add("juguete 2")
         Listbox1.Items.Add("juguete 3")

@@ -429,8 +429,10 @@ Partial Public Class acessorios
         ' Image.FromFile keeps the file open until the returned image is disposed. It throws
         ' FileNotFoundException when the picture is absent from the folder and
         ' OutOfMemoryException when the file is not a readable image, so every name in caminho
-        ' must match a file shipped beside the assembly.
+        ' must match a file shipped beside the assembly. The picture it replaces is disposed.
+        Dim anterior As System.Drawing.Image = Image1.Image
         Image1.Image = System.Drawing.Image.FromFile(CStr(pasta & caminho(Listbox1.SelectedIndex)))
+        If anterior IsNot Nothing Then anterior.Dispose()
     End Sub
 
   End Class

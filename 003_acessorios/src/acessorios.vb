@@ -27,6 +27,9 @@ Partial Class acessorios
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
+            If disposing AndAlso Image1.Image IsNot Nothing Then
+                Image1.Image.Dispose()
+            End If
         Finally
             MyBase.Dispose(disposing)
         End Try
@@ -214,7 +217,10 @@ Partial Class acessorios
         Dim appPath As String = My.Application.Info.DirectoryPath
         ' caminho(0) is appended to the application directory with no separator added.
         ' Image.FromFile keeps the file open for as long as the image is in use.
-        Image1.Image = System.Drawing.Image.FromFile(appPath & caminho(0))
+        ' A code that matches no branch leaves caminho(0) empty, and no picture is shown.
+        If caminho(0) IsNot Nothing Then
+            Image1.Image = System.Drawing.Image.FromFile(appPath & caminho(0))
+        End If
         ' Setting Text on a ListBox selects the item with matching text, if there is one, so this
         ' sets the initial selection.
         Listbox1.Text = ace_inicial

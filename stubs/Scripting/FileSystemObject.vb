@@ -48,6 +48,10 @@ Public Class TextStream
         writer.WriteLine(text)
     End Sub
 
+    Public Sub Write(ByVal text As String)
+        writer.Write(text)
+    End Sub
+
     Public Sub Close()
         If reader IsNot Nothing Then reader.Close()
         If writer IsNot Nothing Then writer.Close()
