@@ -31,13 +31,12 @@ Public Class materiais
     'Comandos para inicializar
 
     <CommandMethod("MATE")> _
-    Public Shared Sub TEX()
+    Public Shared Sub iniciaMate()
         ' The string is queued rather than run, so TEX starts only after MATE has ended. The
         ' underscore and dot prefixes ask for the global, built-in command name, and the trailing
         ' space acts as Enter.
         acadApp.DocumentManager.MdiActiveDocument. _
                        SendStringToExecute("_.TEX ", True, False, False)
-        Exit Sub
     End Sub
 
 
@@ -55,7 +54,7 @@ Public Class materiais
         Dim args As New ResultBuffer
         ' The name is sent with its c: prefix, so it must match the LISP definition exactly,
         ' prefix included.
-        args.Add(New TypedValue(CInt(LispDataType.Text), "c:MATE11"))
+        args.Add(New TypedValue(LispDataType.Text, "c:MATE11"))
 
         ' Send it to AutoCAD through the acedInvoke() function
         Dim lisp_result As IntPtr = IntPtr.Zero
@@ -78,7 +77,7 @@ Public Class materiais
 
     Public Shared Sub chamamate2()
         Dim args As New ResultBuffer
-        args.Add(New TypedValue(CInt(LispDataType.Text), "c:MATE2"))
+        args.Add(New TypedValue(LispDataType.Text, "c:MATE2"))
 
         ' Send it to AutoCAD through the acedInvoke() function
         Dim lisp_result As IntPtr = IntPtr.Zero
@@ -150,7 +149,7 @@ Public Class materiais
         ' This and every wrapper below repeat the same invoke-and-check pattern as chamaMate11.
         ' Only the LISP function name changes.
         Dim args As New ResultBuffer
-        args.Add(New TypedValue(CInt(LispDataType.Text), "c:Criatex1"))
+        args.Add(New TypedValue(LispDataType.Text, "c:Criatex1"))
 
         ' Send it to AutoCAD through the acedInvoke() function
         Dim lisp_result As IntPtr = IntPtr.Zero
@@ -168,7 +167,7 @@ Public Class materiais
 
     Public Shared Sub CriaTex2()
         Dim args As New ResultBuffer
-        args.Add(New TypedValue(CInt(LispDataType.Text), "c:Criatex2"))
+        args.Add(New TypedValue(LispDataType.Text, "c:Criatex2"))
 
         ' Send it to AutoCAD through the acedInvoke() function
         Dim lisp_result As IntPtr = IntPtr.Zero
@@ -192,7 +191,7 @@ Public Class materiais
     ''' </summary>
     Public Shared Sub novoplastico()
         Dim args As New ResultBuffer
-        args.Add(New TypedValue(CInt(LispDataType.Text), "c:novoplastico"))
+        args.Add(New TypedValue(LispDataType.Text, "c:novoplastico"))
 
         ' Send it to AutoCAD through the acedInvoke() function
         Dim lisp_result As IntPtr = IntPtr.Zero
@@ -209,7 +208,7 @@ Public Class materiais
 
     Public Shared Sub novometal()
         Dim args As New ResultBuffer
-        args.Add(New TypedValue(CInt(LispDataType.Text), "c:novometal"))
+        args.Add(New TypedValue(LispDataType.Text, "c:novometal"))
 
         ' Send it to AutoCAD through the acedInvoke() function
         Dim lisp_result As IntPtr = IntPtr.Zero
@@ -226,7 +225,7 @@ Public Class materiais
 
     Public Shared Sub novacor()
         Dim args As New ResultBuffer
-        args.Add(New TypedValue(CInt(LispDataType.Text), "c:novacor"))
+        args.Add(New TypedValue(LispDataType.Text, "c:novacor"))
 
         ' Send it to AutoCAD through the acedInvoke() function
         Dim lisp_result As IntPtr = IntPtr.Zero
@@ -240,10 +239,9 @@ Public Class materiais
             Throw New Exception("Something wrong")
         End If
     End Sub
-#Region "Sub Class"
     Public Shared Sub novogranito()
         Dim args As New ResultBuffer
-        args.Add(New TypedValue(CInt(LispDataType.Text), "c:novogranito"))
+        args.Add(New TypedValue(LispDataType.Text, "c:novogranito"))
 
         ' Send it to AutoCAD through the acedInvoke() function
         Dim lisp_result As IntPtr = IntPtr.Zero
@@ -261,7 +259,7 @@ Public Class materiais
 
     Public Shared Sub novamadeira()
         Dim args As New ResultBuffer
-        args.Add(New TypedValue(CInt(LispDataType.Text), "c:novamadeira"))
+        args.Add(New TypedValue(LispDataType.Text, "c:novamadeira"))
 
         ' Send it to AutoCAD through the acedInvoke() function
         Dim lisp_result As IntPtr = IntPtr.Zero
@@ -279,7 +277,7 @@ Public Class materiais
 
     Public Shared Sub novoazulejo()
         Dim args As New ResultBuffer
-        args.Add(New TypedValue(CInt(LispDataType.Text), "c:novoazulejo"))
+        args.Add(New TypedValue(LispDataType.Text, "c:novoazulejo"))
 
         ' Send it to AutoCAD through the acedInvoke() function
         Dim lisp_result As IntPtr = IntPtr.Zero
@@ -297,7 +295,7 @@ Public Class materiais
 
     Public Shared Sub novaparede()
         Dim args As New ResultBuffer
-        args.Add(New TypedValue(CInt(LispDataType.Text), "c:novaparede"))
+        args.Add(New TypedValue(LispDataType.Text, "c:novaparede"))
 
         ' Send it to AutoCAD through the acedInvoke() function
         Dim lisp_result As IntPtr = IntPtr.Zero
@@ -315,7 +313,7 @@ Public Class materiais
 
     Public Shared Sub novopisoceramico()
         Dim args As New ResultBuffer
-        args.Add(New TypedValue(CInt(LispDataType.Text), "c:novopisoceramico"))
+        args.Add(New TypedValue(LispDataType.Text, "c:novopisoceramico"))
 
         ' Send it to AutoCAD through the acedInvoke() function
         Dim lisp_result As IntPtr = IntPtr.Zero
@@ -333,7 +331,7 @@ Public Class materiais
 
     Public Shared Sub novopisomadeirado()
         Dim args As New ResultBuffer
-        args.Add(New TypedValue(CInt(LispDataType.Text), "c:novopisomadeirado"))
+        args.Add(New TypedValue(LispDataType.Text, "c:novopisomadeirado"))
 
         ' Send it to AutoCAD through the acedInvoke() function
         Dim lisp_result As IntPtr = IntPtr.Zero
@@ -349,11 +347,9 @@ Public Class materiais
 
     End Sub
 
-#End Region
-
     Public Shared Sub novotecido()
         Dim args As New ResultBuffer
-        args.Add(New TypedValue(CInt(LispDataType.Text), "c:novotecido"))
+        args.Add(New TypedValue(LispDataType.Text, "c:novotecido"))
 
         ' Send it to AutoCAD through the acedInvoke() function
         Dim lisp_result As IntPtr = IntPtr.Zero
@@ -370,7 +366,7 @@ Public Class materiais
 
     Public Shared Sub novovidro()
         Dim args As New ResultBuffer
-        args.Add(New TypedValue(CInt(LispDataType.Text), "c:novovidro"))
+        args.Add(New TypedValue(LispDataType.Text, "c:novovidro"))
 
         ' Send it to AutoCAD through the acedInvoke() function
         Dim lisp_result As IntPtr = IntPtr.Zero

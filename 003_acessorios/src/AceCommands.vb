@@ -36,9 +36,9 @@ Public Class AceCommands
         ' Get our return value from the command
 
         rbReturn = New ResultBuffer()
-        ' Type code 5005 marks the value as a string, here the name of the LISP function to
+        ' The Text type code marks the value as a string, here the name of the LISP function to
         ' invoke.
-        rbReturn.Add(New TypedValue(5005, "c:ACE1"))
+        rbReturn.Add(New TypedValue(LispDataType.Text, "c:ACE1"))
 
         ' The routine's result is not read; only the returned status is checked.
         retStatus = acedInvoke(rbReturn.UnmanagedObject, _
@@ -67,7 +67,7 @@ Public Class AceCommands
         ' Get our return value from the command
 
         rbReturn = New ResultBuffer()
-        rbReturn.Add(New TypedValue(5005, "c:ACE2"))
+        rbReturn.Add(New TypedValue(LispDataType.Text, "c:ACE2"))
 
         retStatus = acedInvoke(rbReturn.UnmanagedObject, _
                                IntPtr.Zero)
