@@ -11,23 +11,20 @@ Public Class criamate
     Dim localizacao As String
     Dim passo As String
     Dim novatext As String
-    Dim contadorlist3 As String
     Private Sub criamate_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The path becomes the plug-in folder only while the DLL is named tex.dll. For example,
         ' "C:\plug\tex.dll" becomes "C:\plug\", with the trailing backslash kept for the file
         ' names appended below.
         pastadomus = Reflection.Assembly.GetExecutingAssembly.Location
         pastadomus = Replace(pastadomus, "tex.dll", "")
-        Dim linha As Integer = 1
-        Dim scrollbar As Integer = 2
+        Const ForReading As Integer = 1
         Dim fso = CreateObject("Scripting.FileSystemObject")
         'LÉ INDICAÇÃO SOBRE O IDIOMA ESCOLHIDO
-        'UTILIZADOR ESCOLHEU INGLÊS (e=2) OU PORTUGUÊS(e=1)
-        Dim readstream = fso.OpenTextFile(pastadomus & "idioma.txt", linha)
+        'UTILIZADOR ESCOLHEU ESPANHOL (e=2) OU PORTUGUÊS(e=1)
+        Dim readstream = fso.OpenTextFile(pastadomus & "idioma.txt", ForReading)
         ' Only the last line of idioma.txt is kept. An empty file leaves idioma unset.
         Do Until readstream.AtEndOfStream = True
-            Dim linhaA = readstream.ReadLine()
-            idioma = linhaA.ToString
+            idioma = readstream.ReadLine()
         Loop
         readstream.close()
         ' This is a string comparison, so any last line sorting after "1", such as "2", switches
@@ -42,8 +39,7 @@ Public Class criamate
     End Sub
     Sub carregainicio()
 
-        Dim linha As Integer = 1
-        Dim scrollbar As Integer = 2
+        Const ForReading As Integer = 1
         ListBox1.Items.Clear()
         ListBox3.Items.Clear()
 
@@ -51,17 +47,15 @@ Public Class criamate
         'LE EM materialnovo.txt que foi adicionado pelo Form1 apenas quando utilizador escolheu "AdicionarNovo"
         'A view deste form é o ultimo material escolhido em Form1
         Dim fso2 = CreateObject("Scripting.FileSystemObject")
-        Dim readstream2 = fso2.OpenTextFile(pastadomus & "materialnovo.txt", linha)
-        Dim linhaAI = readstream2.ReadLine()
-        TextBox1.Text = linhaAI
+        Dim readstream2 = fso2.OpenTextFile(pastadomus & "materialnovo.txt", ForReading)
+        TextBox1.Text = readstream2.ReadLine()
         readstream2.close()
 
         'POPULA LISTBOX1  COM VALORES DE MATERIAIS DO PROJETO
         Dim fso = CreateObject("Scripting.FileSystemObject")
-        Dim readstream = fso.OpenTextFile(pastadomus & "materiaisprojeto.txt", linha)
+        Dim readstream = fso.OpenTextFile(pastadomus & "materiaisprojeto.txt", ForReading)
         Do While Not (readstream.AtEndofStream = True)
-            Dim linhaA = readstream.ReadLine
-            ListBox1.Items.Add(linhaA)
+            ListBox1.Items.Add(readstream.ReadLine)
         Loop
         ' A name missing from the list leaves SelectedIndex at -1, and no texture row is selected.
         ListBox1.SelectedItem = TextBox1.Text
@@ -70,9 +64,6 @@ Public Class criamate
 
         '"LINHA" DO ICO e INDEX DA LISTA SÃO COLOCADOS EM passo
         '" passo " IDENTIFICA LINHA A SER EDITADA EM textura.txt E ListBox3.SELECTEDINDEX em IMAGEM()
-        linha = 1
-        scrollbar = 2
-        contadorlist3 = 0
 
 
         'VERIFICA SELEÇÃO EM LISTBOX1
@@ -80,12 +71,10 @@ Public Class criamate
         'CARREGA CAMINHO DE IMAGEM EM LISTBOX3.SELECTEDITEM
         'COLOCA IMAGEM MATCHING NA PICTUREBOX1 E CAMINHO NA TEXTBOX2
         Dim fso3 = CreateObject("Scripting.FileSystemObject")
-        Dim readstream3 = fso3.OpenTextFile(pastadomus & "passo.txt", linha)
+        Dim readstream3 = fso3.OpenTextFile(pastadomus & "passo.txt", ForReading)
         Do
             If readstream3.AtEndOfStream = True Then Exit Do
-            Dim linhaA = readstream3.ReadLine
-            contadorlist3 += 1
-            ListBox3.Items.Add(linhaA)
+            ListBox3.Items.Add(readstream3.ReadLine)
 
         Loop
         readstream3.close()
@@ -168,9 +157,6 @@ Public Class criamate
             PictureBox1.Image = Bitmap.FromFile(novatext)
             If anterior IsNot Nothing Then anterior.Dispose()
             atualiza()
-
-        Else
-            Exit Sub
         End If
 
     End Sub
@@ -183,37 +169,30 @@ Public Class criamate
 
     End Sub
     Sub atualiza()
-        ' With no row selected in ListBox3 this is Nothing, and no line of passo.txt is replaced.
-        Dim materialnovo As String = CStr(ListBox3.SelectedItem)
-        Dim localnovo As String = novatext
-
         Dim fileReaderS = CreateObject("Scripting.FileSystemObject")
         Dim readStream = fileReaderS.OpenTextFile((pastadomus & "passo.txt"), 1)
 
 
-        Dim numerolinha As String
-        Dim numeroicone As Integer
+        Dim textolinha As String
+        Dim numerolinha As Integer
         Dim antes As String = String.Empty
         Dim escrever As Object
-        Dim textovar As String
-        numeroicone = -1
+        numerolinha = -1
         While readStream.AtEndofStream <> True
-            numerolinha = readStream.ReadLine
-            numeroicone += 1
-            ' Only the line at the selected zero-based position is replaced. All other lines are
-            ' copied in order.
-            If numeroicone = ListBox1.SelectedIndex Then
+            textolinha = readStream.ReadLine
+            numerolinha += 1
+            ' Only the line at the selected zero-based position is replaced, so with no material
+            ' selected none is. All other lines are copied in order.
+            If numerolinha = ListBox1.SelectedIndex Then
                 antes = antes & novatext & Environment.NewLine
             Else
-                antes = antes & numerolinha & Environment.NewLine
+                antes = antes & textolinha & Environment.NewLine
             End If
         End While
         readStream.close()
-        numeroicone = -1
-        textovar = pastadomus & "passo.txt"
         Dim myFS = CreateObject("Scripting.FileSystemObject")
         ' The True argument overwrites passo.txt. antes already ends each line with a newline.
-        escrever = myFS.CreateTextFile(textovar, True)
+        escrever = myFS.CreateTextFile(pastadomus & "passo.txt", True)
         escrever.Write(antes)
         escrever.Close()
         ' The reload shows the path just saved.
