@@ -13,8 +13,7 @@ Imports Autodesk.AutoCAD.Geometry
 ''' </summary>
 Public Class AccessoriesForm
     Dim pastadomus, idioma As String
-    Dim caminho(99)
-    Dim i As Short, A, ace_inicial, nace As String
+    Dim _lastResult As Short, _payload, _categoryCode As String
     ''' <summary>
     ''' Declare passes ByVal String as an ANSI string by default, so only single-byte characters
     ''' reach the DLL; every command built in gravahard uses character codes below 128.
@@ -26,39 +25,37 @@ Public Class AccessoriesForm
         ' Replace is case-sensitive and replaces every match, so the path stays unchanged if the
         ' DLL file is renamed; idioma.txt is expected in the same folder as the DLL.
         pastadomus = Replace(pastadomus, "acessorios.dll", "")
-        Dim a, b As Integer, pw, pr
-        ' 1 is the FileSystemObject ForReading mode passed to OpenTextFile.
-        a = 1
-        b = 2
-        pw = CreateObject("Scripting.FileSystemObject")
+        Const ForReading As Integer = 1
+        Dim fso, readstream
+        fso = CreateObject("Scripting.FileSystemObject")
         ' There is no error handling here, so a missing idioma.txt stops the Load handler with an
         ' exception.
-        pr = pw.OpenTextFile(pastadomus + "idioma.txt", a)
-        idioma = pr.ReadLine()
-        pr.close()
+        readstream = fso.OpenTextFile(pastadomus + "idioma.txt", ForReading)
+        idioma = readstream.ReadLine()
+        readstream.close()
     End Sub
     ''' <summary>
     ''' Sends three commands to C500 in fixed order, with the category command between the other
-    ''' two; the return values go into i and are not read.
+    ''' two; the return values go into _lastResult and are not read.
     ''' </summary>
     Private Sub gravahard()
         ' coloca nomeamento na hard
-        A = Chr(3) + "40N" + "7" + Chr(54) + "XC01"
-        i = C500(A)
-        ' Mid$ keeps at most the first two characters of nace, e.g. "ip" gives Chr(2) + "ip" +
-        ' Chr(24), four characters.
-        A = Chr(2) + Mid$(nace, 1, 2) + Chr(24)
-        i = C500(A)
-        A = Chr(5) + "40N" + "7" + Chr(54) + "XC01"
-        i = C500(A)
+        _payload = Chr(3) + "40N" + "7" + Chr(54) + "XC01"
+        _lastResult = C500(_payload)
+        ' Mid$ keeps at most the first two characters of _categoryCode, e.g. "ip" gives Chr(2) +
+        ' "ip" + Chr(24), four characters.
+        _payload = Chr(2) + Mid$(_categoryCode, 1, 2) + Chr(24)
+        _lastResult = C500(_payload)
+        _payload = Chr(5) + "40N" + "7" + Chr(54) + "XC01"
+        _lastResult = C500(_payload)
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Only an exact "1" picks the codes ending in "p"; any other line, including one with
         ' spaces, picks the other set.
         If idioma = "1" Then
-            nace = "ip"
+            _categoryCode = "ip"
         Else
-            nace = "ic"
+            _categoryCode = "ic"
         End If
         Call gravahard()
         Me.Close()
@@ -66,9 +63,9 @@ Public Class AccessoriesForm
     End Sub
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If idioma = "1" Then
-            nace = "cp"
+            _categoryCode = "cp"
         Else
-            nace = "cc"
+            _categoryCode = "cc"
         End If
         Call gravahard()
         Me.Close()
@@ -76,9 +73,9 @@ Public Class AccessoriesForm
     End Sub
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         If idioma = "1" Then
-            nace = "dp"
+            _categoryCode = "dp"
         Else
-            nace = "dc"
+            _categoryCode = "dc"
         End If
         Call gravahard()
         Me.Close()
@@ -86,9 +83,9 @@ Public Class AccessoriesForm
     End Sub
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         If idioma = "1" Then
-            nace = "bp"
+            _categoryCode = "bp"
         Else
-            nace = "bc"
+            _categoryCode = "bc"
         End If
         Call gravahard()
         Me.Close()
@@ -96,22 +93,22 @@ Public Class AccessoriesForm
     End Sub
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         ' Same code whatever the language setting.
-        nace = "r1"
+        _categoryCode = "r1"
         Call gravahard()
         Me.Close()
         AceCommands.abre()
     End Sub
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        nace = "r2"
+        _categoryCode = "r2"
         Call gravahard()
         Me.Close()
         AceCommands.abre()
     End Sub
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         If idioma = "1" Then
-            nace = "ap"
+            _categoryCode = "ap"
         Else
-            nace = "ac"
+            _categoryCode = "ac"
         End If
         Call gravahard()
         Me.Close()
@@ -119,9 +116,9 @@ Public Class AccessoriesForm
     End Sub
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         If idioma = "1" Then
-            nace = "op"
+            _categoryCode = "op"
         Else
-            nace = "oc"
+            _categoryCode = "oc"
         End If
         Call gravahard()
         Me.Close()
@@ -129,9 +126,9 @@ Public Class AccessoriesForm
     End Sub
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         If idioma = "1" Then
-            nace = "up"
+            _categoryCode = "up"
         Else
-            nace = "uc"
+            _categoryCode = "uc"
         End If
         Call gravahard()
         Me.Close()
@@ -139,9 +136,9 @@ Public Class AccessoriesForm
     End Sub
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         If idioma = "1" Then
-            nace = "lp"
+            _categoryCode = "lp"
         Else
-            nace = "lc"
+            _categoryCode = "lc"
         End If
         Call gravahard()
         Me.Close()
@@ -149,9 +146,9 @@ Public Class AccessoriesForm
     End Sub
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         If idioma = "1" Then
-            nace = "tp"
+            _categoryCode = "tp"
         Else
-            nace = "tc"
+            _categoryCode = "tc"
         End If
         Call gravahard()
         Me.Close()
@@ -159,9 +156,9 @@ Public Class AccessoriesForm
     End Sub
     Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
         If idioma = "1" Then
-            nace = "sp"
+            _categoryCode = "sp"
         Else
-            nace = "sc"
+            _categoryCode = "sc"
         End If
         Call gravahard()
         Me.Close()
@@ -169,9 +166,9 @@ Public Class AccessoriesForm
     End Sub
     Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
         If idioma = "1" Then
-            nace = "ep"
+            _categoryCode = "ep"
         Else
-            nace = "ec"
+            _categoryCode = "ec"
         End If
         Call gravahard()
         Me.Close()
@@ -179,9 +176,9 @@ Public Class AccessoriesForm
     End Sub
     Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
         If idioma = "1" Then
-            nace = "pe"
+            _categoryCode = "pe"
         Else
-            nace = "pe"
+            _categoryCode = "pe"
         End If
         Call gravahard()
         Me.Close()
@@ -189,9 +186,9 @@ Public Class AccessoriesForm
     End Sub
     Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
         If idioma = "1" Then
-            nace = "7c"
+            _categoryCode = "7c"
         Else
-            nace = "7c"
+            _categoryCode = "7c"
         End If
         Call gravahard()
         Me.Close()
